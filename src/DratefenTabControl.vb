@@ -1,0 +1,26 @@
+Public Class DratefenTabControl
+    Inherits Windows.Forms.TabControl
+
+#Region "Costruttore"
+
+    ''' <summary>
+    ''' Same styles as DratefenGroupBox. EnableNotifyMessage is required for OnNotifyMessage to be
+    ''' called at all.
+    ''' </summary>
+    Public Sub New()
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+        Me.SetStyle(ControlStyles.EnableNotifyMessage, True)
+    End Sub
+
+#End Region
+
+
+    Protected Overrides Sub OnNotifyMessage(ByVal m As System.Windows.Forms.Message)
+        'Filter out the WM_ERASEBKGND message
+        If m.Msg = 20 Then
+        Else
+            MyBase.OnNotifyMessage(m)
+        End If
+    End Sub
+
+End Class
