@@ -4,14 +4,14 @@ Partial Class Procedura_guidata
     Friend WithEvents Label115 As System.Windows.Forms.Label
     Friend WithEvents btnRicercaMan As System.Windows.Forms.Button
     Friend WithEvents Label116 As System.Windows.Forms.Label
-    Friend WithEvents TabPage9 As Dratefen.DratefenTabPage
+    Friend WithEvents TabPage9 As EasyZ8TC.DratefenTabPage
     Friend WithEvents Label89 As System.Windows.Forms.Label
     Friend WithEvents ComboBoxNewParity As System.Windows.Forms.ComboBox
     Friend WithEvents Label119 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox43 As Dratefen.DratefenGroupBox
+    Friend WithEvents GroupBox43 As EasyZ8TC.DratefenGroupBox
     Friend WithEvents Label148 As System.Windows.Forms.Label
     Friend WithEvents cmbMBon As System.Windows.Forms.ComboBox
-    Friend WithEvents TabPage10 As Dratefen.DratefenTabPage
+    Friend WithEvents TabPage10 As EasyZ8TC.DratefenTabPage
     Friend WithEvents Label152 As System.Windows.Forms.Label
     Friend WithEvents Label166 As System.Windows.Forms.Label
     Friend WithEvents btnSendMultipleStrum As System.Windows.Forms.Button
@@ -26,7 +26,7 @@ Partial Class Procedura_guidata
     Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
     Friend WithEvents TextBoxGiuntofreddo1 As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents DratefenGroupBox1 As Dratefen.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox1 As EasyZ8TC.DratefenGroupBox
     Friend WithEvents LabelBaud As System.Windows.Forms.Label
     Friend WithEvents LabelAddr As System.Windows.Forms.Label
     Friend WithEvents picSwitchAddr3 As System.Windows.Forms.PictureBox
@@ -49,7 +49,7 @@ Partial Class Procedura_guidata
     Friend WithEvents labelSwitchAddr1 As System.Windows.Forms.Label
     Friend WithEvents labelSwitchAddr3 As System.Windows.Forms.Label
     Friend WithEvents labelSwitchAddr2 As System.Windows.Forms.Label
-    Friend WithEvents DratefenGroupBox4 As Dratefen.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox4 As EasyZ8TC.DratefenGroupBox
     Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
     Friend WithEvents Label132 As System.Windows.Forms.Label
     Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
@@ -74,7 +74,7 @@ Partial Class Procedura_guidata
     Friend WithEvents ComboBoxFiltraggio1_2 As System.Windows.Forms.ComboBox
     Friend WithEvents Label147 As System.Windows.Forms.Label
     Friend WithEvents Label73 As System.Windows.Forms.Label
-    Friend WithEvents DratefenGroupBox8 As Dratefen.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox8 As EasyZ8TC.DratefenGroupBox
     Friend WithEvents ComboBoxTipoFloatingPoint As System.Windows.Forms.ComboBox
     Friend WithEvents Label71 As System.Windows.Forms.Label
 End Class

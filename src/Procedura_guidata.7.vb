@@ -3,8 +3,6 @@ Imports System.IO
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
 
-    Dim TabPage10 As DratefenTabPage = New DratefenTabPage
-
     ''' <summary>
     ''' Reads the saved language before the form is built. The ini file sits in the user's Documents
     ''' folder under Dratefen\EasyZ8TC, and no folder is created here.
