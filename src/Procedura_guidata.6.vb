@@ -17,7 +17,7 @@ Partial Public Class Procedura_guidata
             ' IndexOf returns -1 and Substring throws; the Catch below reports that error.
             sb = sb.Substring(0, sb.IndexOf(" "))
             Dim parita As Parity
-            If Me.cmbModbusParity.SelectedIndex = 0 Then parita = Parity.None Else If Me.cmbModbusParity.SelectedIndex = 1 Then parita = Parity.Even Else parita = Parity.Odd
+            If Me.cmbModbusParity.SelectedIndex = 0 Then parita = Parity.None Else If Me.cmbModbusParity.SelectedIndex = 2 Then parita = Parity.Even Else parita = Parity.Odd
             mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(sb), parita, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
@@ -265,7 +265,6 @@ Partial Public Class Procedura_guidata
             End If
 
             '*********************************************************************************************
-            If mCom.Serial_isOpen Then mCom.Serial_Close()
             Dim lett(-1) As Integer
 
             ' Integer division gives 33. The bar moves to 33, then 66, then 100.

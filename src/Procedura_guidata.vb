@@ -75,13 +75,13 @@ Partial Public Class Procedura_guidata
 
     Public inifile As String
     ' Seriale Modbus
-    Private mCom As clsSeriale
+    Private mCom As New clsSeriale
     ''' <summary>
     ''' mCom and mRtu are not WithEvents, so Handles clauses cannot attach to them. Any event they
     ''' raise must be wired with AddHandler. Remove the handler before replacing the instance, or
     ''' the old object keeps a delegate to this form and the form is not collected.
     ''' </summary>
-    Private mRtu As clsModbus
+    Private mRtu As New clsModbus
     ''' <summary>
     ''' Array fields stay Nothing until assigned. For Each, Length or UBound on Nothing throws, so
     ''' every array here must be created before first use.
@@ -103,84 +103,84 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private ricautAddr As Integer
 
-    Private sezMain As String
+    Private sezMain As String = "CONFIGURATION"
     ''' <summary>
     ''' Each of these strings is the stored name for one setting. Type, enable, fail action and
     ''' KeyFailVault keys have one field per channel. Unit, compensation and filter keys have one
     ''' field per channel pair, like their combo boxes. Renaming the value held in a key stops saved
     ''' configurations that use the old name from loading into that setting.
     ''' </summary>
-    Private KeyInputType1 As String
-    Private KeyInputType2 As String
-    Private KeyInputType3 As String
-    Private KeyInputType4 As String
-    Private KeyInputType5 As String
-    Private KeyInputType6 As String
-    Private KeyInputType7 As String
-    Private KeyInputType8 As String
-    Private KeyUnit1_2 As String
-    Private KeyUnit3_4 As String
-    Private KeyUnit5_6 As String
-    Private KeyUnit7_8 As String
-    Private KeyCompensation1_2 As String
-    Private KeyCompensation3_4 As String
-    Private KeyCompensation5_6 As String
-    Private KeyCompensation7_8 As String
+    Private KeyInputType1 As String = "INPUT TYPE 1"
+    Private KeyInputType2 As String = "INPUT TYPE 2"
+    Private KeyInputType3 As String = "INPUT TYPE 3"
+    Private KeyInputType4 As String = "INPUT TYPE 4"
+    Private KeyInputType5 As String = "INPUT TYPE 5"
+    Private KeyInputType6 As String = "INPUT TYPE 6"
+    Private KeyInputType7 As String = "INPUT TYPE 7"
+    Private KeyInputType8 As String = "INPUT TYPE 8"
+    Private KeyUnit1_2 As String = "UNIT 1_2"
+    Private KeyUnit3_4 As String = "UNIT 3_4"
+    Private KeyUnit5_6 As String = "UNIT 5_6"
+    Private KeyUnit7_8 As String = "UNIT 7_8"
+    Private KeyCompensation1_2 As String = "COMPENSATION 1_2"
+    Private KeyCompensation3_4 As String = "COMPENSATION 3_4"
+    Private KeyCompensation5_6 As String = "COMPENSATION 5_6"
+    Private KeyCompensation7_8 As String = "COMPENSATION 7_8"
     ''' <summary>
     ''' There is one key for all channels, matching ComboBoxReiezioneFreqRete.
     ''' </summary>
-    Private KeyFrequency As String
-    Private KeyFilter1_2 As String
-    Private KeyFilter3_4 As String
-    Private KeyFilter5_6 As String
-    Private KeyFilter7_8 As String
+    Private KeyFrequency As String = "FREQUENCY"
+    Private KeyFilter1_2 As String = "FILTER 1_2"
+    Private KeyFilter3_4 As String = "FILTER 3_4"
+    Private KeyFilter5_6 As String = "FILTER 5_6"
+    Private KeyFilter7_8 As String = "FILTER 7_8"
 
     ''' <summary>
     ''' KeyEnable1 to KeyEnable8 pair with the Integer fields Enable1 to Enable8 further down.
     ''' </summary>
-    Private KeyEnable1 As String
-    Private KeyEnable2 As String
-    Private KeyEnable3 As String
-    Private KeyEnable4 As String
-    Private KeyEnable5 As String
-    Private KeyEnable6 As String
-    Private KeyEnable7 As String
-    Private KeyEnable8 As String
+    Private KeyEnable1 As String = "ENABLE 1"
+    Private KeyEnable2 As String = "ENABLE 2"
+    Private KeyEnable3 As String = "ENABLE 3"
+    Private KeyEnable4 As String = "ENABLE 4"
+    Private KeyEnable5 As String = "ENABLE 5"
+    Private KeyEnable6 As String = "ENABLE 6"
+    Private KeyEnable7 As String = "ENABLE 7"
+    Private KeyEnable8 As String = "ENABLE 8"
 
-    Private KeyFailAction1 As String
-    Private KeyFailAction2 As String
-    Private KeyFailAction3 As String
-    Private KeyFailAction4 As String
-    Private KeyFailAction5 As String
-    Private KeyFailAction6 As String
-    Private KeyFailAction7 As String
-    Private KeyFailAction8 As String
+    Private KeyFailAction1 As String = "FAIL ACTION 1"
+    Private KeyFailAction2 As String = "FAIL ACTION 2"
+    Private KeyFailAction3 As String = "FAIL ACTION 3"
+    Private KeyFailAction4 As String = "FAIL ACTION 4"
+    Private KeyFailAction5 As String = "FAIL ACTION 5"
+    Private KeyFailAction6 As String = "FAIL ACTION 6"
+    Private KeyFailAction7 As String = "FAIL ACTION 7"
+    Private KeyFailAction8 As String = "FAIL ACTION 8"
 
-    Private KeyFailVault1 As String
-    Private KeyFailVault2 As String
-    Private KeyFailVault3 As String
-    Private KeyFailVault4 As String
-    Private KeyFailVault5 As String
-    Private KeyFailVault6 As String
-    Private KeyFailVault7 As String
-    Private KeyFailVault8 As String
+    Private KeyFailVault1 As String = "FAIL VALUE 1"
+    Private KeyFailVault2 As String = "FAIL VALUE 2"
+    Private KeyFailVault3 As String = "FAIL VALUE 3"
+    Private KeyFailVault4 As String = "FAIL VALUE 4"
+    Private KeyFailVault5 As String = "FAIL VALUE 5"
+    Private KeyFailVault6 As String = "FAIL VALUE 6"
+    Private KeyFailVault7 As String = "FAIL VALUE 7"
+    Private KeyFailVault8 As String = "FAIL VALUE 8"
 
     ''' <summary>
     ''' The stored word-order choice must agree with ComboBoxTipoFloatingPoint.
     ''' </summary>
-    Private KeyFloatingPointType As String
+    Private KeyFloatingPointType As String = "FLOATING POINT TYPE"
     ''' <summary>
     ''' VB identifiers are case-insensitive. A new field named KeyModAddr, for example, would clash
     ''' with keyModAddr even though the prefixes look different.
     ''' </summary>
-    Private keyModConfiguration As String
+    Private keyModConfiguration As String = "MODBUS CONFIGURATION"
     ''' <summary>
     ''' The stored address is subject to the 1 to 247 limit.
     ''' </summary>
-    Private keyModAddr As String
-    Private keyModBaud As String
-    Private keyModParity As String
-    Private keyModResponse As String
+    Private keyModAddr As String = "MODBUS ADDRESS"
+    Private keyModBaud As String = "MODBUS BAUD"
+    Private keyModParity As String = "MODBUS PARITY"
+    Private keyModResponse As String = "MODBUS RESPONSE DELAY"
 
     ''' <summary>
     ''' dimVALIS is stored separately, so nothing ties it to VALIs.Length. When one changes, the
@@ -205,10 +205,9 @@ Partial Public Class Procedura_guidata
     Private Enable8 As Integer
 
     ''' <summary>
-    ''' ra_index indexes ra_values and must stay below its Length. Like the other arrays, ra_values
-    ''' is Nothing until created.
+    ''' ra_index indexes ra_values and must stay below its Length.
     ''' </summary>
-    Private ra_values() As String
+    Private ra_values() As String = {"4,0,1-3", "3,0,1-3"}
     Private ra_index As Integer
     ''' <summary>
     ''' A range bounded by ra_addr and ra_addr_max should stay within 1 to 247. Going past 247
