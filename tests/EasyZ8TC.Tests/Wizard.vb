@@ -67,9 +67,9 @@ Friend NotInheritable Class Wizard
                     l.lstLingue.SelectedItem = Language
                     l.btnOk.PerformClick()
                 End If
-            ElseIf f.Modal AndAlso f IsNot Form AndAlso Files.Count > 0 Then
+            ElseIf f.Modal AndAlso Files.Count > 0 Then
                 ' Mono's file dialog: its file name box and its Open/Save button.
-                Dim name As Control = Find(f, Function(c) TypeOf c Is ComboBox AndAlso c.Visible)
+                Dim name As Control = Find(f, Function(c) TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
                 name.Text = Files.Dequeue()
                 CType(Find(f, Function(c) TypeOf c Is Button AndAlso (c.Text.Contains("Open") OrElse c.Text.Contains("Save"))), Button).PerformClick()
             End If
