@@ -14,6 +14,17 @@ Public Class SerialTests
         w.Click(w.Form.btnAvanti)
     End Sub
 
+    ''' <summary>Connected, through the default configuration (see ConfigTests), to Read from the module.</summary>
+    Private Shared Sub ReadFromModule(ByVal w As Wizard)
+            Connect(w)
+            Config.NewConfiguration(w)
+            w.Click(w.Form.ButtonHome)
+            w.Click(w.Form.btnRicercaMan)
+            w.Click(w.Form.btnAvanti)
+            w.Click(w.Form.btnModCfg)
+            w.Click(w.Form.btnLoadStrum)
+    End Sub
+
     <Fact>
     Public Sub AutomaticSearchFindsTheModule()
         Stand.WriteRegs(1, 0, 24 * 256 + 7)
@@ -102,13 +113,7 @@ Public Class SerialTests
     Public Sub ReadDecodesTheModuleConfiguration()
         Stand.WriteRegs(1, 52, &H20A, 53, &HE251, 54, &H1000, 55, &H4803, 56, &H8770, 57, &H8041, 58, 7, 65, 300)
         Using w As New Wizard()
-            Connect(w)
-            Config.NewConfiguration(w)
-            w.Click(w.Form.ButtonHome)
-            w.Click(w.Form.btnRicercaMan)
-            w.Click(w.Form.btnAvanti)
-            w.Click(w.Form.btnModCfg)
-            w.Click(w.Form.btnLoadStrum)
+            ReadFromModule(w)
             Assert.Equal("TabPage29", w.Page())
             Assert.Equal(EasyZ8TC.My.Resources.ReadOk, w.Messages.Last())
             Dim f = w.Form
@@ -160,13 +165,7 @@ Public Class SerialTests
     <Fact>
     Public Sub CloneSendsWithTheNewAddress()
         Using w As New Wizard()
-            Connect(w)
-            Config.NewConfiguration(w)
-            w.Click(w.Form.ButtonHome)
-            w.Click(w.Form.btnRicercaMan)
-            w.Click(w.Form.btnAvanti)
-            w.Click(w.Form.btnModCfg)
-            w.Click(w.Form.btnLoadStrum)
+            ReadFromModule(w)
             w.Click(w.Form.btnSendMultipleStrum)
             Assert.Equal("TabPage10", w.Page())
             w.Form.numAddrSendMult.Value = 2
