@@ -451,7 +451,7 @@ Partial Public Class Procedura_guidata
     ''' <summary>
     ''' Keeps the type box and its mV twin in step. Index 0 on ComboBoxTipo1 sets ComboBoxTipo1_mV
     ''' to 0, and any other index sets it to 1. ComboBoxTipoX_mV_SelectedIndexChanged writes the
-    ''' other way, so a change in either box reaches the other.
+    ''' other way, turning the channel off or on, and leaves a type already chosen as it is.
     ''' </summary>
     Private Sub ComboBoxTipo1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipo1.SelectedIndexChanged
         'cambio tutte le tipologie mV del 1mo gruppo
@@ -734,8 +734,8 @@ Partial Public Class Procedura_guidata
 
     ''' <summary>
     ''' One handler serves all eight mV boxes, and sender picks the channel. Index 0 sets the
-    ''' matching ComboBoxTipo to 0, and any other index sets it to 1. Each branch exits after its
-    ''' channel.
+    ''' matching ComboBoxTipo to 0; any other index sets it to 1 only when the channel is off
+    ''' (index 0 or -1), so a type already chosen stays. Each branch exits after its channel.
     ''' </summary>
     Private Sub ComboBoxTipoX_mV_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipo2_mV.SelectedIndexChanged, ComboBoxTipo1_mV.SelectedIndexChanged, ComboBoxTipo4_mV.SelectedIndexChanged, ComboBoxTipo3_mV.SelectedIndexChanged, ComboBoxTipo6_mV.SelectedIndexChanged, ComboBoxTipo5_mV.SelectedIndexChanged, ComboBoxTipo8_mV.SelectedIndexChanged, ComboBoxTipo7_mV.SelectedIndexChanged
         Dim index_first As Boolean
@@ -744,7 +744,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo1_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo1.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo1.SelectedIndex <= 0 Then
                 ComboBoxTipo1.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -755,7 +755,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo2_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo2.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo2.SelectedIndex <= 0 Then
                 ComboBoxTipo2.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -767,7 +767,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo3_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo3.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo3.SelectedIndex <= 0 Then
                 ComboBoxTipo3.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -778,7 +778,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo4_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo4.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo4.SelectedIndex <= 0 Then
                 ComboBoxTipo4.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -791,7 +791,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo5_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo5.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo5.SelectedIndex <= 0 Then
                 ComboBoxTipo5.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -802,7 +802,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo6_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo6.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo6.SelectedIndex <= 0 Then
                 ComboBoxTipo6.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -815,7 +815,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo7_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo7.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo7.SelectedIndex <= 0 Then
                 ComboBoxTipo7.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()
@@ -826,7 +826,7 @@ Partial Public Class Procedura_guidata
             index_first = (ComboBoxTipo8_mV.SelectedIndex = 0)
             If index_first Then
                 ComboBoxTipo8.SelectedIndex = 0 'n/a ohm
-            Else
+            ElseIf ComboBoxTipo8.SelectedIndex <= 0 Then
                 ComboBoxTipo8.SelectedIndex = 1 '°C
             End If
             AbilitaVisualizzazioneValorePredefinito()

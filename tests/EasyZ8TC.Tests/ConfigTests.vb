@@ -83,9 +83,7 @@ Public Class ConfigTests
             Assert.Contains("INPUT TYPE 1=Type R,3", IO.File.ReadAllText(file))
         End Using
         Using w As New Wizard()
-            ' From the default configuration, as a type set on a fresh form is moved to 1 by its mV twin.
-            Config.NewConfiguration(w)
-            w.Click(w.Form.ButtonHome)
+            w.Click(w.Form.btnAvanti)
             w.Click(w.Form.btnOffline)
             w.Click(w.Form.btnModCfg)
             w.Files.Enqueue(file)

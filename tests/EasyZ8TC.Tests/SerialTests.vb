@@ -14,15 +14,11 @@ Public Class SerialTests
         w.Click(w.Form.btnAvanti)
     End Sub
 
-    ''' <summary>Connected, through the default configuration (see ConfigTests), to Read from the module.</summary>
+    ''' <summary>Connected, straight to Read from the module.</summary>
     Private Shared Sub ReadFromModule(ByVal w As Wizard)
-            Connect(w)
-            Config.NewConfiguration(w)
-            w.Click(w.Form.ButtonHome)
-            w.Click(w.Form.btnRicercaMan)
-            w.Click(w.Form.btnAvanti)
-            w.Click(w.Form.btnModCfg)
-            w.Click(w.Form.btnLoadStrum)
+        Connect(w)
+        w.Click(w.Form.btnModCfg)
+        w.Click(w.Form.btnLoadStrum)
     End Sub
 
     <Fact>
