@@ -42,19 +42,23 @@ Partial Public Class Procedura_guidata
         Else
             visualizzaConfermaMsg = False
         End If
+        f.Dispose()
     End Function
     Public Sub visualizzaMsg(ByVal s As String)
         Dim f As frmVisualizzaMessaggio = New frmVisualizzaMessaggio(1, s, Me.Location, Me.Size)
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Public Sub visualizzaMsgErrore(ByVal s As String, ByVal ex As Exception)
         Dim f As frmVisualizzaMessaggio = New frmVisualizzaMessaggio(1, s, Me.Location, Me.Size)
         f.ShowDialog()
+        f.Dispose()
 
         ' The full exception text goes in a second dialog, only after the first one is closed.
         If Not ex Is Nothing Then
             f = New frmVisualizzaMessaggio(1, ex.ToString, Me.Location, Me.Size)
             f.ShowDialog()
+            f.Dispose()
         End If
     End Sub
 

@@ -410,7 +410,7 @@ Partial Public Class Procedura_guidata
             res = mRtu.Read_Holding_Registers(0, 1)
             If res.Length = 1 Then
                 'sono connesso 
-                fw = res(0) / 256
+                fw = res(0) \ 256
                 ' Register 0 divided by 256 must equal 24, the same model that check_fw_rel checks
                 ' again. On a hit the port stays open; every other path closes it.
                 If fw = 24 Then
@@ -472,6 +472,7 @@ Partial Public Class Procedura_guidata
                 mCom.Serial_Close()
                 Return 1
             End If
+            mCom.Serial_Close()
 
             Return 0
         Catch ex As Exception

@@ -359,7 +359,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 64
+            pBar1.Value = 90
 
 
             ReDim outMB(0)
@@ -369,7 +369,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 72
+            pBar1.Value = 92
 
 
             ReDim outMB(0)
@@ -379,7 +379,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 80
+            pBar1.Value = 94
 
             ReDim outMB(0)
             outMB(0) = NumericUpDownForzaturaVal8.Value
@@ -388,7 +388,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 88
+            pBar1.Value = 96
 
             ' Sent only after every configuration register before it has been acknowledged.
             reply = mRtu.Write_Single_Register(40, &HCCCC)

@@ -262,6 +262,7 @@ Partial Public Class Procedura_guidata
                 btnAvanti.Enabled = False
                 btnIndietro.Enabled = False
                 nuovaTab()
+                Exit Sub
             End If
 
             '*********************************************************************************************

@@ -212,17 +212,17 @@ Partial Public Class Procedura_guidata
         Try
             ' Variabili locali
             Dim n As Integer
-            Dim nComSelected As Integer
+            Dim comSelected As Object
             Dim com As String()
 
             ' Verifica le combo delle porte libere
-            nComSelected = cmbModbusCom.SelectedIndex
+            comSelected = cmbModbusCom.SelectedItem
 
             com = mCom.Get_Serial()
             Array.Sort(com)
             Array.Reverse(com)
 
-            ' Clearing the items also resets the selection to -1, which is why the index was saved
+            ' Clearing the items also resets the selection to -1, which is why the port was saved
             ' first.
             cmbModbusCom.Items.Clear()
 
@@ -230,11 +230,10 @@ Partial Public Class Procedura_guidata
                 cmbModbusCom.Items.Add(com(n))
             Next n
 
-            ' Restores the saved index, not the saved port name, so a changed list can put a
-            ' different port at that index. An index past the new end throws, and the Catch then
-            ' leaves nothing selected.
+            ' Restores the saved port by name, so it stays selected wherever the changed list puts
+            ' it; a port that is gone leaves nothing selected.
             If com.Length > 0 Then
-                cmbModbusCom.SelectedIndex = nComSelected
+                cmbModbusCom.SelectedItem = comSelected
             End If
         Catch ex As Exception
         End Try

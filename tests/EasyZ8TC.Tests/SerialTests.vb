@@ -63,12 +63,13 @@ Public Class SerialTests
 
     <Fact>
     Public Sub ManualConnectionReachesTheMenuConnected()
-        Stand.WriteRegs(1, 0, 24 * 256 + 12)
+        ' A release of 128 or more in the low byte still reads as model 24.
+        Stand.WriteRegs(1, 0, 24 * 256 + 200)
         Using w As New Wizard()
             Connect(w)
             Assert.Equal("TabPage27", w.Page())
             Assert.StartsWith(EasyZ8TC.My.Resources.ConnessoaZ, w.Messages(0))
-            Assert.Equal(EasyZ8TC.My.Resources.StConnesso & "12", w.Form.txtStato.Text)
+            Assert.Equal(EasyZ8TC.My.Resources.StConnesso & "200", w.Form.txtStato.Text)
         End Using
     End Sub
 
