@@ -64,14 +64,14 @@ Partial Public Class Procedura_guidata
 
                 ' CStr uses the current culture, so the decimal separator in the file follows the
                 ' regional settings of the saving machine.
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault1, CStr(NumericUpDownForzaturaVal1.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault2, CStr(NumericUpDownForzaturaVal2.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault3, CStr(NumericUpDownForzaturaVal3.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault4, CStr(NumericUpDownForzaturaVal4.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault5, CStr(NumericUpDownForzaturaVal5.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault6, CStr(NumericUpDownForzaturaVal6.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault7, CStr(NumericUpDownForzaturaVal7.Value))
-                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailVault8, CStr(NumericUpDownForzaturaVal8.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue1, CStr(NumericUpDownForzaturaVal1.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue2, CStr(NumericUpDownForzaturaVal2.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue3, CStr(NumericUpDownForzaturaVal3.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue4, CStr(NumericUpDownForzaturaVal4.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue5, CStr(NumericUpDownForzaturaVal5.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue6, CStr(NumericUpDownForzaturaVal6.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue7, CStr(NumericUpDownForzaturaVal7.Value))
+                clsINI.INI_SCRIVI(strFilename, sezMain, KeyFailValue8, CStr(NumericUpDownForzaturaVal8.Value))
 
                 clsINI.INI_SCRIVI(strFilename, sezMain, KeyFloatingPointType, encodeCmb(ComboBoxTipoFloatingPoint))
                 clsINI.INI_SCRIVI(strFilename, sezMain, keyModConfiguration, encodeCmb(cmbMBon))
@@ -171,14 +171,14 @@ Partial Public Class Procedura_guidata
                 decodeCmb(ComboBoxComportamentoGuasto7, clsINI.INI_LEGGI(strFilename, sezMain, KeyFailAction7, ""))
                 decodeCmb(ComboBoxComportamentoGuasto8, clsINI.INI_LEGGI(strFilename, sezMain, KeyFailAction8, ""))
 
-                NumericUpDownForzaturaVal1.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault1, "")
-                NumericUpDownForzaturaVal2.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault2, "")
-                NumericUpDownForzaturaVal3.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault3, "")
-                NumericUpDownForzaturaVal4.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault4, "")
-                NumericUpDownForzaturaVal5.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault5, "")
-                NumericUpDownForzaturaVal6.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault6, "")
-                NumericUpDownForzaturaVal7.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault7, "")
-                NumericUpDownForzaturaVal8.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailVault8, "")
+                NumericUpDownForzaturaVal1.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue1, "")
+                NumericUpDownForzaturaVal2.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue2, "")
+                NumericUpDownForzaturaVal3.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue3, "")
+                NumericUpDownForzaturaVal4.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue4, "")
+                NumericUpDownForzaturaVal5.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue5, "")
+                NumericUpDownForzaturaVal6.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue6, "")
+                NumericUpDownForzaturaVal7.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue7, "")
+                NumericUpDownForzaturaVal8.Value = clsINI.INI_LEGGI(strFilename, sezMain, KeyFailValue8, "")
 
                 decodeCmb(ComboBoxTipoFloatingPoint, clsINI.INI_LEGGI(strFilename, sezMain, KeyFloatingPointType, ""))
 

@@ -76,7 +76,7 @@ Partial Public Class Procedura_guidata
     ''' Home stops all three timers so none keeps firing behind the first page. It then returns to
     ''' stato 1 with both wizard buttons enabled.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         Timer4.Stop()
         Timer3.Stop()
         Timer2.Stop()
@@ -398,11 +398,11 @@ Partial Public Class Procedura_guidata
     ''' and the port refresh starts.
     ''' </summary>
     Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
-        Dim check_sendModbus As Boolean
+        Dim check As Boolean
         If offline Then
-            check_sendModbus = ricercaOffline()
+            check = ricercaOffline()
 
-            If (Not check_sendModbus) Then
+            If (Not check) Then
                 stato = 6
                 nuovaTab()
                 btnIndietro.Enabled = True

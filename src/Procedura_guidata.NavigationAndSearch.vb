@@ -377,9 +377,9 @@ Partial Public Class Procedura_guidata
 
     Private Function checkConnected(ByVal com As String, ByVal baud As Integer, ByVal p As Integer, ByVal addr As Integer) As Boolean
 
-        ' This fw is local and hides the form field, so a scan hit does not update the release
-        ' shown by showStatoConnesso.
-        Dim par As Parity, res() As Integer, fw As Integer
+        ' Only the model is read here; check_fw_rel sets the release (fw) that showStatoConnesso
+        ' shows.
+        Dim par As Parity, res() As Integer, model As Integer
 
         Try
             If mCom.Serial_isOpen Then
@@ -410,10 +410,10 @@ Partial Public Class Procedura_guidata
             res = mRtu.Read_Holding_Registers(0, 1)
             If res.Length = 1 Then
                 'sono connesso 
-                fw = res(0) \ 256
+                model = res(0) \ 256
                 ' Register 0 divided by 256 must equal 24, the same model that check_fw_rel checks
                 ' again. On a hit the port stays open; every other path closes it.
-                If fw = 24 Then
+                If model = 24 Then
                     Return 1
                 End If
             End If
@@ -599,7 +599,7 @@ Partial Public Class Procedura_guidata
     ''' combinations remain, and both exit paths leave it stopped.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Dim par As String
+        Dim entry As String
         Timer3.Stop()
         ' Progress is the attempt count over ra_total. ra_tent counts from 1, and with ra_total 30
         ' the 15th tick shows 50.
@@ -608,17 +608,17 @@ Partial Public Class Procedura_guidata
         ' Each ra_values entry reads "baudIndex,parity,min-max". The first field indexes
         ' cmbModbusBaud.Items, the second is the parity index used by checkConnected, and the last
         ' is the inclusive address range.
-        par = ra_values(ra_index)
+        entry = ra_values(ra_index)
         Dim vn, bd, pr, mx, mn As String, v As Integer
-        vn = par.Substring(0, par.IndexOf(","))
+        vn = entry.Substring(0, entry.IndexOf(","))
         v = Integer.Parse(vn)
-        par = par.Substring(par.IndexOf(",") + 1)
-        bd = cmbModbusBaud.Items(Integer.Parse(vn))
+        entry = entry.Substring(entry.IndexOf(",") + 1)
+        bd = cmbModbusBaud.Items(v)
         bd = bd.Substring(0, bd.IndexOf(" "))
-        pr = par.Substring(0, par.IndexOf(","))
-        par = par.Substring(par.IndexOf(",") + 1)
-        mn = par.Substring(0, par.IndexOf("-"))
-        mx = par.Substring(par.IndexOf("-") + 1)
+        pr = entry.Substring(0, entry.IndexOf(","))
+        entry = entry.Substring(entry.IndexOf(",") + 1)
+        mn = entry.Substring(0, entry.IndexOf("-"))
+        mx = entry.Substring(entry.IndexOf("-") + 1)
         ' ra_newAddr is False only when a new entry starts, so the address range is loaded once
         ' per entry and ra_addr then advances across ticks.
         If Not ra_newAddr Then

@@ -12,13 +12,13 @@ Partial Public Class Procedura_guidata
             ' The port is reopened with the baud, parity and COM port now selected on the form.
             ' This makes a port left open with older settings get closed first.
             If mCom.Serial_isOpen Then mCom.Serial_Close()
-            Dim sb As String = CStr(Me.cmbModbusBaud.Items.Item(Me.cmbModbusBaud.SelectedIndex))
+            Dim baud As String = CStr(Me.cmbModbusBaud.Items.Item(Me.cmbModbusBaud.SelectedIndex))
             ' The baud rate is the item text up to its first space. If the text has no space,
             ' IndexOf returns -1 and Substring throws; the Catch below reports that error.
-            sb = sb.Substring(0, sb.IndexOf(" "))
+            baud = baud.Substring(0, baud.IndexOf(" "))
             Dim parita As Parity
             If Me.cmbModbusParity.SelectedIndex = 0 Then parita = Parity.None Else If Me.cmbModbusParity.SelectedIndex = 2 Then parita = Parity.Even Else parita = Parity.Odd
-            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(sb), parita, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(baud), parita, 8, StopBits.One, 300, Handshake.None)
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
             mRtu.Address = CInt(Me.numModbusAddr.Value)
@@ -31,7 +31,7 @@ Partial Public Class Procedura_guidata
 
             ' Raised from the 300 set above before the register reads start.
             mRtu.Timeout = 600
-            Dim contaDispAttivi As Integer = 0
+            Dim noRejectionCount As Integer = 0
             ReDim lett(2)
 
             '****************************************************************************************************
@@ -65,7 +65,7 @@ Partial Public Class Procedura_guidata
             If (lett(0) And &H4000) = 0 Then Me.ComboBoxTipo2.SelectedIndex = 0 Else Me.ComboBoxTipo2.SelectedIndex = (lett(0) And &HF) + 1
             If (lett(0) And &H2000) <> 0 Then Me.ComboBoxUnitaMisura1_2.SelectedIndex = 1 Else Me.ComboBoxUnitaMisura1_2.SelectedIndex = 0
             If (lett(0) And &H1000) <> 0 Then Me.ComboBoxCompensazioneGiuntoFreddo1_2.SelectedIndex = 1 Else Me.ComboBoxCompensazioneGiuntoFreddo1_2.SelectedIndex = 0
-            If (lett(0) And &H800) = 0 Then contaDispAttivi += 1
+            If (lett(0) And &H800) = 0 Then noRejectionCount += 1
             ' Bits 8-10 give a filter index of 0 to 7. Example: 0x0500 gives 5.
             Me.ComboBoxFiltraggio1_2.SelectedIndex = CInt((lett(0) And &H700) / 256)
             Me.pBar2.Value = 40
@@ -81,7 +81,7 @@ Partial Public Class Procedura_guidata
             If (lett(0) And &H4000) = 0 Then Me.ComboBoxTipo4.SelectedIndex = 0 Else Me.ComboBoxTipo4.SelectedIndex = (lett(0) And &HF) + 1
             If (lett(0) And &H2000) <> 0 Then Me.ComboBoxUnitaMisura3_4.SelectedIndex = 1 Else Me.ComboBoxUnitaMisura3_4.SelectedIndex = 0
             If (lett(0) And &H1000) <> 0 Then Me.ComboBoxCompensazioneGiuntoFreddo3_4.SelectedIndex = 1 Else Me.ComboBoxCompensazioneGiuntoFreddo3_4.SelectedIndex = 0
-            If (lett(0) And &H800) = 0 Then contaDispAttivi += 1
+            If (lett(0) And &H800) = 0 Then noRejectionCount += 1
             Me.ComboBoxFiltraggio3_4.SelectedIndex = CInt((lett(0) And &H700) / 256)
             Me.pBar2.Value = 50
 
@@ -96,7 +96,7 @@ Partial Public Class Procedura_guidata
             If (lett(0) And &H4000) = 0 Then Me.ComboBoxTipo6.SelectedIndex = 0 Else Me.ComboBoxTipo6.SelectedIndex = (lett(0) And &HF) + 1
             If (lett(0) And &H2000) <> 0 Then Me.ComboBoxUnitaMisura5_6.SelectedIndex = 1 Else Me.ComboBoxUnitaMisura5_6.SelectedIndex = 0
             If (lett(0) And &H1000) <> 0 Then Me.ComboBoxCompensazioneGiuntoFreddo5_6.SelectedIndex = 1 Else Me.ComboBoxCompensazioneGiuntoFreddo5_6.SelectedIndex = 0
-            If (lett(0) And &H800) = 0 Then contaDispAttivi += 1
+            If (lett(0) And &H800) = 0 Then noRejectionCount += 1
             Me.ComboBoxFiltraggio5_6.SelectedIndex = CInt((lett(0) And &H700) / 256)
             Me.pBar2.Value = 60
 
@@ -111,7 +111,7 @@ Partial Public Class Procedura_guidata
             If (lett(0) And &H4000) = 0 Then Me.ComboBoxTipo8.SelectedIndex = 0 Else Me.ComboBoxTipo8.SelectedIndex = (lett(0) And &HF) + 1
             If (lett(0) And &H2000) <> 0 Then Me.ComboBoxUnitaMisura7_8.SelectedIndex = 1 Else Me.ComboBoxUnitaMisura7_8.SelectedIndex = 0
             If (lett(0) And &H1000) <> 0 Then Me.ComboBoxCompensazioneGiuntoFreddo7_8.SelectedIndex = 1 Else Me.ComboBoxCompensazioneGiuntoFreddo7_8.SelectedIndex = 0
-            If (lett(0) And &H800) = 0 Then contaDispAttivi += 1
+            If (lett(0) And &H800) = 0 Then noRejectionCount += 1
             Me.ComboBoxFiltraggio7_8.SelectedIndex = CInt((lett(0) And &H700) / 256)
             Me.pBar2.Value = 90
 
@@ -155,7 +155,7 @@ Partial Public Class Procedura_guidata
             Me.NumericUpDownForzaturaVal8.Value = lett(7)
             ' Index 1 when fewer than two of registers 53 to 56 had bit 0x800 clear; otherwise
             ' index 0.
-            If contaDispAttivi < 2 Then Me.ComboBoxReiezioneFreqRete.SelectedIndex = 1 Else Me.ComboBoxReiezioneFreqRete.SelectedIndex = 0
+            If noRejectionCount < 2 Then Me.ComboBoxReiezioneFreqRete.SelectedIndex = 1 Else Me.ComboBoxReiezioneFreqRete.SelectedIndex = 0
 
             Me.pBar2.Value = 100
             ' Every exit from this function closes the port: here on success, and in
@@ -241,11 +241,11 @@ Partial Public Class Procedura_guidata
         Try
 
 
-            Dim sb As String = CStr(Me.cmbModbusBaud.Items.Item(Me.cmbModbusBaud.SelectedIndex))
-            sb = sb.Substring(0, sb.IndexOf(" "))
+            Dim baud As String = CStr(Me.cmbModbusBaud.Items.Item(Me.cmbModbusBaud.SelectedIndex))
+            baud = baud.Substring(0, baud.IndexOf(" "))
             Dim parita As Parity
             If Me.cmbModbusParity.SelectedIndex = 0 Then parita = Parity.None Else If Me.cmbModbusParity.SelectedIndex = 2 Then parita = Parity.Even Else parita = Parity.Odd
-            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(sb), parita, 8, StopBits.One, 300, Handshake.None)
+            mCom.Serial_Open(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(baud), parita, 8, StopBits.One, 300, Handshake.None)
 
             mRtu.Modbus_setSerial(mCom)
             mRtu.nRetry = 3
@@ -253,7 +253,7 @@ Partial Public Class Procedura_guidata
             mRtu.Timeout = 1000
 
             '*********************************************************************************************
-            If Not checkConnected(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(sb), parita, CInt(Me.numModbusAddr.Value)) Then
+            If Not checkConnected(Me.cmbModbusCom.Items(Me.cmbModbusCom.SelectedIndex), CInt(baud), parita, CInt(Me.numModbusAddr.Value)) Then
                 Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
                 Me.txtStato.Text = My.Resources.StNonConnesso
@@ -391,7 +391,7 @@ Partial Public Class Procedura_guidata
             'floating point
             ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(57, 1)
-            Dim reg1 As Integer = lett(0)
+            Dim reg57 As Integer = lett(0)
 
             'leggo valori canali
             ReDim lett(16)
@@ -401,7 +401,7 @@ Partial Public Class Procedura_guidata
             ' receiveModbus shows as index 1 of ComboBoxTipoFloatingPoint. All eight pairs (0-1 up
             ' to 14-15) must be swapped, or the value of each channel is built from its words in
             ' the opposite order.
-            If (reg1 And &H8000) <> 0 Then          'configuro EndianSwap (stampo i valori scambiati tra loro)
+            If (reg57 And &H8000) <> 0 Then          'configuro EndianSwap (stampo i valori scambiati tra loro)
                 Dim app As Integer = lett(1)
                 lett(1) = lett(0)
                 lett(0) = app

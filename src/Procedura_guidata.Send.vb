@@ -58,14 +58,14 @@ Partial Public Class Procedura_guidata
             decodeCmb(ComboBoxComportamentoGuasto7, clsINI.INI_LEGGI(infile, sezMain, KeyFailAction7, ""))
             decodeCmb(ComboBoxComportamentoGuasto8, clsINI.INI_LEGGI(infile, sezMain, KeyFailAction8, ""))
 
-            NumericUpDownForzaturaVal1.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault1, ""))
-            NumericUpDownForzaturaVal2.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault2, ""))
-            NumericUpDownForzaturaVal3.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault3, ""))
-            NumericUpDownForzaturaVal4.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault4, ""))
-            NumericUpDownForzaturaVal5.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault5, ""))
-            NumericUpDownForzaturaVal6.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault6, ""))
-            NumericUpDownForzaturaVal7.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault7, ""))
-            NumericUpDownForzaturaVal8.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailVault8, ""))
+            NumericUpDownForzaturaVal1.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue1, ""))
+            NumericUpDownForzaturaVal2.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue2, ""))
+            NumericUpDownForzaturaVal3.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue3, ""))
+            NumericUpDownForzaturaVal4.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue4, ""))
+            NumericUpDownForzaturaVal5.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue5, ""))
+            NumericUpDownForzaturaVal6.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue6, ""))
+            NumericUpDownForzaturaVal7.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue7, ""))
+            NumericUpDownForzaturaVal8.Value = CDec(clsINI.INI_LEGGI(infile, sezMain, KeyFailValue8, ""))
 
             decodeCmb(ComboBoxTipoFloatingPoint, clsINI.INI_LEGGI(infile, sezMain, KeyFloatingPointType, ""))
 
@@ -101,7 +101,7 @@ Partial Public Class Procedura_guidata
     ''' can report the result itself. Returns True only if no write before register 40 got an empty
     ''' reply and nothing threw.
     ''' </summary>
-    Public Function sendModbus(ByRef pBar1 As System.Windows.Forms.ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
+    Public Function sendModbus(ByRef pBar As System.Windows.Forms.ProgressBar, Optional ByVal sh As Boolean = True) As Boolean
 
         Try
             Dim par As Parity
@@ -151,7 +151,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 8
+            pBar.Value = 8
 
             ReDim outMB(0)
             ' The baud index goes in the high byte and the response delay in the low byte. For
@@ -165,7 +165,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 16
+            pBar.Value = 16
 
 
             ' ReDim clears the array, so no bits from the previous register carry over.
@@ -203,7 +203,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 24
+            pBar.Value = 24
 
 
             ReDim outMB(0)
@@ -230,7 +230,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 32
+            pBar.Value = 32
 
 
             ReDim outMB(0)
@@ -257,7 +257,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 40
+            pBar.Value = 40
 
             ReDim outMB(0)
             outMB(0) = 0
@@ -283,7 +283,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 48
+            pBar.Value = 48
 
             ReDim outMB(0)
             outMB(0) = 0
@@ -307,7 +307,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 56
+            pBar.Value = 56
 
 
             ReDim outMB(0)
@@ -319,7 +319,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 64
+            pBar.Value = 64
 
 
             ReDim outMB(0)
@@ -329,7 +329,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 72
+            pBar.Value = 72
 
 
             ReDim outMB(0)
@@ -339,7 +339,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 80
+            pBar.Value = 80
 
 
             ReDim outMB(0)
@@ -349,7 +349,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 88
+            pBar.Value = 88
 
 
             ReDim outMB(0)
@@ -359,7 +359,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 90
+            pBar.Value = 90
 
 
             ReDim outMB(0)
@@ -369,7 +369,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 92
+            pBar.Value = 92
 
 
             ReDim outMB(0)
@@ -379,7 +379,7 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 94
+            pBar.Value = 94
 
             ReDim outMB(0)
             outMB(0) = NumericUpDownForzaturaVal8.Value
@@ -388,12 +388,12 @@ Partial Public Class Procedura_guidata
                 sendModbusError(Nothing, sh)
                 Return False
             End If
-            pBar1.Value = 96
+            pBar.Value = 96
 
             ' Sent only after every configuration register before it has been acknowledged.
             reply = mRtu.Write_Single_Register(40, &HCCCC)
 
-            pBar1.Value = 100
+            pBar.Value = 100
             mCom.Serial_Close()
 
             If sh Then visualizzaMsg(My.Resources.SendOk)

@@ -106,7 +106,7 @@ Partial Public Class Procedura_guidata
     Private sezMain As String = "CONFIGURATION"
     ''' <summary>
     ''' Each of these strings is the stored name for one setting. Type, enable, fail action and
-    ''' KeyFailVault keys have one field per channel. Unit, compensation and filter keys have one
+    ''' KeyFailValue keys have one field per channel. Unit, compensation and filter keys have one
     ''' field per channel pair, like their combo boxes. Renaming the value held in a key stops saved
     ''' configurations that use the old name from loading into that setting.
     ''' </summary>
@@ -156,14 +156,14 @@ Partial Public Class Procedura_guidata
     Private KeyFailAction7 As String = "FAIL ACTION 7"
     Private KeyFailAction8 As String = "FAIL ACTION 8"
 
-    Private KeyFailVault1 As String = "FAIL VALUE 1"
-    Private KeyFailVault2 As String = "FAIL VALUE 2"
-    Private KeyFailVault3 As String = "FAIL VALUE 3"
-    Private KeyFailVault4 As String = "FAIL VALUE 4"
-    Private KeyFailVault5 As String = "FAIL VALUE 5"
-    Private KeyFailVault6 As String = "FAIL VALUE 6"
-    Private KeyFailVault7 As String = "FAIL VALUE 7"
-    Private KeyFailVault8 As String = "FAIL VALUE 8"
+    Private KeyFailValue1 As String = "FAIL VALUE 1"
+    Private KeyFailValue2 As String = "FAIL VALUE 2"
+    Private KeyFailValue3 As String = "FAIL VALUE 3"
+    Private KeyFailValue4 As String = "FAIL VALUE 4"
+    Private KeyFailValue5 As String = "FAIL VALUE 5"
+    Private KeyFailValue6 As String = "FAIL VALUE 6"
+    Private KeyFailValue7 As String = "FAIL VALUE 7"
+    Private KeyFailValue8 As String = "FAIL VALUE 8"
 
     ''' <summary>
     ''' The stored word-order choice must agree with ComboBoxTipoFloatingPoint.
