@@ -288,10 +288,9 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function ricercaOffline() As Boolean
-        Dim coms() As String = {}
+        Dim coms() As String = mCom.Get_Serial
         Dim i As Integer
 
-        coms = mCom.Get_Serial
         Array.Sort(coms)
         Array.Reverse(coms)
         If coms.Length > 0 Then
@@ -406,7 +405,6 @@ Partial Public Class Procedura_guidata
 
             'ora provo a collegarmi
             'ricerco i dati firmware
-            ReDim res(-1)
             res = mRtu.Read_Holding_Registers(0, 1)
             If res.Length = 1 Then
                 'sono connesso 
@@ -456,7 +454,6 @@ Partial Public Class Procedura_guidata
 
             'ora provo a collegarmi
             'ricerco i dati firmware
-            ReDim res(-1)
             res = mRtu.Read_Holding_Registers(0, 1)
             If res.Length = 1 Then
                 'sono connesso 

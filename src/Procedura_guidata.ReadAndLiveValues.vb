@@ -24,7 +24,7 @@ Partial Public Class Procedura_guidata
             mRtu.Address = CInt(Me.numModbusAddr.Value)
             mRtu.Timeout = 300
 
-            Dim lett(-1) As Integer
+            Dim lett() As Integer
 
             Me.pBar2.Value = 10
 
@@ -32,7 +32,6 @@ Partial Public Class Procedura_guidata
             ' Raised from the 300 set above before the register reads start.
             mRtu.Timeout = 600
             Dim noRejectionCount As Integer = 0
-            ReDim lett(2)
 
             '****************************************************************************************************
             lett = mRtu.Read_Holding_Registers(51, 2)
@@ -48,10 +47,9 @@ Partial Public Class Procedura_guidata
             Me.NumericUpDownModbusNewAddr.Value = CDec((lett(0) And &HFF00) / 256)
             Me.ComboBoxNewParity.SelectedIndex = lett(0) And &H3
             Me.ComboBoxNewBaud.SelectedIndex = CInt((lett(1) And &HFF00) / 256)
-            Me.NumericUpDownModbusDelayResponse.Value = CDec((lett(1) And &HFF))
+            Me.NumericUpDownModbusDelayResponse.Value = lett(1) And &HFF
             '****************************************************************************************************
             Me.pBar2.Value = 30
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(53, 1)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -71,7 +69,6 @@ Partial Public Class Procedura_guidata
             Me.pBar2.Value = 40
 
             '****************************************************************************************************
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(54, 1)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -86,7 +83,6 @@ Partial Public Class Procedura_guidata
             Me.pBar2.Value = 50
 
             '****************************************************************************************************
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(55, 1)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -101,7 +97,6 @@ Partial Public Class Procedura_guidata
             Me.pBar2.Value = 60
 
             '****************************************************************************************************
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(56, 1)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -116,7 +111,6 @@ Partial Public Class Procedura_guidata
             Me.pBar2.Value = 90
 
             '****************************************************************************************************
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(57, 1)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -136,7 +130,6 @@ Partial Public Class Procedura_guidata
 
             Me.pBar2.Value = 90
             '****************************************************************************************************
-            ReDim lett(8)
             lett = mRtu.Read_Holding_Registers(58, 8)
             If lett.Length = 0 Then
                 rcvModbusError(Nothing)
@@ -266,13 +259,12 @@ Partial Public Class Procedura_guidata
             End If
 
             '*********************************************************************************************
-            Dim lett(-1) As Integer
+            Dim lett() As Integer
 
             ' Integer division gives 33. The bar moves to 33, then 66, then 100.
             Const pBarStep As Integer = 100 \ 3
             Me.pBarReading.Value = 0
             Dim d1, d2, d3, d4, d5, d6, d7, d8 As Integer
-            ReDim lett(4)
             lett = mRtu.Read_Holding_Registers(53, 4)
             ' d1 to d8 come from bits 0x8000 (odd channel) and 0x4000 (even channel) of registers
             ' 53 to 56. These are the same bits that make receiveModbus set a ComboBoxTipo to
@@ -295,7 +287,6 @@ Partial Public Class Procedura_guidata
             If d8 <> 0 Then Me.gboxTestConf8.Enabled = True Else Me.gboxTestConf8.Enabled = False
 
             '*********************************************************************************************
-            ReDim lett(1)
             ' In register 1, bits 0x8000, 0x4000, 0x2000 and 0x1000 are shared by channel pairs
             ' 1-2, 3-4, 5-6 and 7-8. Bits 0x800 down to 0x10 give one sensor fault per channel, 1
             ' to 8. A channel whose d flag is 0 always shows the LED off, whatever its bit says.
@@ -386,15 +377,12 @@ Partial Public Class Procedura_guidata
 
             '****************************************************************************************************
             'leggo unita di misura canali
-            Dim lettUnita(4) As Integer
-            lettUnita = mRtu.Read_Holding_Registers(53, 4)
+            Dim lettUnita() As Integer = mRtu.Read_Holding_Registers(53, 4)
             'floating point
-            ReDim lett(1)
             lett = mRtu.Read_Holding_Registers(57, 1)
             Dim reg57 As Integer = lett(0)
 
             'leggo valori canali
-            ReDim lett(16)
             lett = mRtu.Read_Holding_Registers(10, 16)
             ' When bit 0x8000 of register 57 is set, the two 16-bit words of every channel value
             ' are swapped in place before getFloat reads them. This is the same bit that
@@ -493,7 +481,6 @@ Partial Public Class Procedura_guidata
 
             '****************************************************************************************************
             'leggo giunto freddo
-            ReDim lett(4)
             lett = mRtu.Read_Holding_Registers(27, 4)
             ' Cold-junction registers 27 to 30 hold tenths of a degree, one per channel pair.
             ' Example: 235 gives 23.5 °C and 0xFFF6 gives -1 °C. The Double is turned into text

@@ -107,7 +107,7 @@ Partial Public Class Procedura_guidata
             Dim par As Parity
             Dim reply() As Byte
             Dim BaudRate As String
-            Dim outMB() As Integer
+            Dim outMB As Integer
 
             ' Closing first makes Serial_Open apply the settings chosen now, even if the port was
             ' already open.
@@ -135,16 +135,12 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 1000
 
-            ReDim outMB(-1)
-            ReDim reply(-1)
-            ReDim outMB(0)
-
             ' The new address goes in the high byte and the parity index in the low byte. For
             ' example, address 5 with parity index 2 gives 0x0502, and index 0 adds nothing. The
             ' port is still opened with the current address and parity, not these.
-            outMB(0) = NumericUpDownModbusNewAddr.Value * 256
-            If ComboBoxNewParity.SelectedIndex > 0 Then outMB(0) = outMB(0) + ComboBoxNewParity.SelectedIndex
-            reply = mRtu.Write_Single_Register(51, outMB(0))
+            outMB = NumericUpDownModbusNewAddr.Value * 256
+            If ComboBoxNewParity.SelectedIndex > 0 Then outMB = outMB + ComboBoxNewParity.SelectedIndex
+            reply = mRtu.Write_Single_Register(51, outMB)
             ' An empty reply means the write failed. The port is closed and the remaining
             ' registers are not written, so the device may be left partly configured.
             If reply.Length = 0 Then
@@ -153,14 +149,13 @@ Partial Public Class Procedura_guidata
             End If
             pBar.Value = 8
 
-            ReDim outMB(0)
             ' The baud index goes in the high byte and the response delay in the low byte. For
             ' example, index 3 with delay 10 gives 0x030A. A delay above 255 would carry into the
             ' baud byte.
-            outMB(0) = ComboBoxNewBaud.SelectedIndex * 256
+            outMB = ComboBoxNewBaud.SelectedIndex * 256
 
-            outMB(0) = outMB(0) + NumericUpDownModbusDelayResponse.Value
-            reply = mRtu.Write_Single_Register(52, outMB(0))
+            outMB = outMB + NumericUpDownModbusDelayResponse.Value
+            reply = mRtu.Write_Single_Register(52, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -168,37 +163,35 @@ Partial Public Class Procedura_guidata
             pBar.Value = 16
 
 
-            ' ReDim clears the array, so no bits from the previous register carry over.
-            ReDim outMB(0)
-            outMB(0) = 0
+            outMB = 0
 
             ' Index 0 leaves the channel's enable bit clear and its type field zero.
             If ComboBoxTipo1.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H8000
+                outMB = outMB Or &H8000
                 ' Register layout for a channel pair. Bit 15 enables the first channel, and its
                 ' type index minus one goes in bits 4-7. Bit 14 enables the second channel, with
                 ' its type in bits 0-3. Bits 13, 12 and 11 hold unit, cold-junction and mains
                 ' rejection. The filter index starts at bit 8. Fields are added rather than ORed,
                 ' so a type index above 16 or a filter index above 7 carries into the next field.
-                outMB(0) = outMB(0) + ((ComboBoxTipo1.SelectedIndex - 1) * 16)
+                outMB = outMB + ((ComboBoxTipo1.SelectedIndex - 1) * 16)
             End If
 
             If ComboBoxTipo2.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H4000
-                outMB(0) = outMB(0) + ((ComboBoxTipo2.SelectedIndex - 1))
+                outMB = outMB Or &H4000
+                outMB = outMB + ((ComboBoxTipo2.SelectedIndex - 1))
             End If
 
-            If ComboBoxUnitaMisura1_2.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H2000
-            If ComboBoxCompensazioneGiuntoFreddo1_2.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H1000
+            If ComboBoxUnitaMisura1_2.SelectedIndex = 1 Then outMB = outMB Or &H2000
+            If ComboBoxCompensazioneGiuntoFreddo1_2.SelectedIndex = 1 Then outMB = outMB Or &H1000
             ' Mains rejection is one setting for the whole module, so the same bit is set in all
             ' four pair registers.
-            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H800
+            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB = outMB Or &H800
 
             ' Example: type index 3 on the first channel, type index 1 on the second, unit index 1
             ' and filter index 2 give 0x8000 + 0x20 + 0x4000 + 0x2000 + 0x200 = 0xE220.
-            outMB(0) = outMB(0) + (ComboBoxFiltraggio1_2.SelectedIndex * 256)
+            outMB = outMB + (ComboBoxFiltraggio1_2.SelectedIndex * 256)
 
-            reply = mRtu.Write_Single_Register(53, outMB(0))
+            reply = mRtu.Write_Single_Register(53, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -206,26 +199,25 @@ Partial Public Class Procedura_guidata
             pBar.Value = 24
 
 
-            ReDim outMB(0)
-            outMB(0) = 0
+            outMB = 0
 
             If ComboBoxTipo3.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H8000
-                outMB(0) = outMB(0) + ((ComboBoxTipo3.SelectedIndex - 1) * 16)
+                outMB = outMB Or &H8000
+                outMB = outMB + ((ComboBoxTipo3.SelectedIndex - 1) * 16)
             End If
 
             If ComboBoxTipo4.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H4000
-                outMB(0) = outMB(0) + ((ComboBoxTipo4.SelectedIndex - 1))
+                outMB = outMB Or &H4000
+                outMB = outMB + ((ComboBoxTipo4.SelectedIndex - 1))
             End If
 
-            If ComboBoxUnitaMisura3_4.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H2000
-            If ComboBoxCompensazioneGiuntoFreddo3_4.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H1000
-            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H800
+            If ComboBoxUnitaMisura3_4.SelectedIndex = 1 Then outMB = outMB Or &H2000
+            If ComboBoxCompensazioneGiuntoFreddo3_4.SelectedIndex = 1 Then outMB = outMB Or &H1000
+            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB = outMB Or &H800
 
-            outMB(0) = outMB(0) + (ComboBoxFiltraggio3_4.SelectedIndex * 256)
+            outMB = outMB + (ComboBoxFiltraggio3_4.SelectedIndex * 256)
 
-            reply = mRtu.Write_Single_Register(54, outMB(0))
+            reply = mRtu.Write_Single_Register(54, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -233,76 +225,73 @@ Partial Public Class Procedura_guidata
             pBar.Value = 32
 
 
-            ReDim outMB(0)
-            outMB(0) = 0
+            outMB = 0
 
             If ComboBoxTipo5.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H8000
-                outMB(0) = outMB(0) + ((ComboBoxTipo5.SelectedIndex - 1) * 16)
+                outMB = outMB Or &H8000
+                outMB = outMB + ((ComboBoxTipo5.SelectedIndex - 1) * 16)
             End If
 
             If ComboBoxTipo6.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H4000
-                outMB(0) = outMB(0) + ((ComboBoxTipo6.SelectedIndex - 1))
+                outMB = outMB Or &H4000
+                outMB = outMB + ((ComboBoxTipo6.SelectedIndex - 1))
             End If
 
-            If ComboBoxUnitaMisura5_6.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H2000
-            If ComboBoxCompensazioneGiuntoFreddo5_6.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H1000
-            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H800
+            If ComboBoxUnitaMisura5_6.SelectedIndex = 1 Then outMB = outMB Or &H2000
+            If ComboBoxCompensazioneGiuntoFreddo5_6.SelectedIndex = 1 Then outMB = outMB Or &H1000
+            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB = outMB Or &H800
 
-            outMB(0) = outMB(0) + (ComboBoxFiltraggio5_6.SelectedIndex * 256)
+            outMB = outMB + (ComboBoxFiltraggio5_6.SelectedIndex * 256)
 
-            reply = mRtu.Write_Single_Register(55, outMB(0))
+            reply = mRtu.Write_Single_Register(55, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
             pBar.Value = 40
 
-            ReDim outMB(0)
-            outMB(0) = 0
+            outMB = 0
 
             If ComboBoxTipo7.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H8000
-                outMB(0) = outMB(0) + ((ComboBoxTipo7.SelectedIndex - 1) * 16)
+                outMB = outMB Or &H8000
+                outMB = outMB + ((ComboBoxTipo7.SelectedIndex - 1) * 16)
             End If
 
             If ComboBoxTipo8.SelectedIndex > 0 Then
-                outMB(0) = outMB(0) Or &H4000
-                outMB(0) = outMB(0) + ((ComboBoxTipo8.SelectedIndex - 1))
+                outMB = outMB Or &H4000
+                outMB = outMB + ((ComboBoxTipo8.SelectedIndex - 1))
             End If
 
-            If ComboBoxUnitaMisura7_8.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H2000
-            If ComboBoxCompensazioneGiuntoFreddo7_8.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H1000
-            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H800
+            If ComboBoxUnitaMisura7_8.SelectedIndex = 1 Then outMB = outMB Or &H2000
+            If ComboBoxCompensazioneGiuntoFreddo7_8.SelectedIndex = 1 Then outMB = outMB Or &H1000
+            If ComboBoxReiezioneFreqRete.SelectedIndex = 1 Then outMB = outMB Or &H800
 
-            outMB(0) = outMB(0) + (ComboBoxFiltraggio7_8.SelectedIndex * 256)
+            outMB = outMB + (ComboBoxFiltraggio7_8.SelectedIndex * 256)
 
-            reply = mRtu.Write_Single_Register(56, outMB(0))
+            reply = mRtu.Write_Single_Register(56, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
             pBar.Value = 48
 
-            ReDim outMB(0)
-            outMB(0) = 0
+            outMB = 0
 
             ' Bit 15 selects the float format. Bits 7 down to 0 hold the fault action for channels
             ' 1 to 8, with channel 1 in bit 7. Only index 1 sets a bit; any other index leaves it
             ' clear.
-            If ComboBoxTipoFloatingPoint.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H8000
+            If ComboBoxTipoFloatingPoint.SelectedIndex = 1 Then outMB = outMB Or &H8000
 
-            If ComboBoxComportamentoGuasto1.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H80
-            If ComboBoxComportamentoGuasto2.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H40
-            If ComboBoxComportamentoGuasto3.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H20
-            If ComboBoxComportamentoGuasto4.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H10
-            If ComboBoxComportamentoGuasto5.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H8
-            If ComboBoxComportamentoGuasto6.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H4
-            If ComboBoxComportamentoGuasto7.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H2
-            If ComboBoxComportamentoGuasto8.SelectedIndex = 1 Then outMB(0) = outMB(0) Or &H1
+            If ComboBoxComportamentoGuasto1.SelectedIndex = 1 Then outMB = outMB Or &H80
+            If ComboBoxComportamentoGuasto2.SelectedIndex = 1 Then outMB = outMB Or &H40
+            If ComboBoxComportamentoGuasto3.SelectedIndex = 1 Then outMB = outMB Or &H20
+            If ComboBoxComportamentoGuasto4.SelectedIndex = 1 Then outMB = outMB Or &H10
+            If ComboBoxComportamentoGuasto5.SelectedIndex = 1 Then outMB = outMB Or &H8
+            If ComboBoxComportamentoGuasto6.SelectedIndex = 1 Then outMB = outMB Or &H4
+            If ComboBoxComportamentoGuasto7.SelectedIndex = 1 Then outMB = outMB Or &H2
+            If ComboBoxComportamentoGuasto8.SelectedIndex = 1 Then outMB = outMB Or &H1
 
-            reply = mRtu.Write_Single_Register(57, outMB(0))
+            reply = mRtu.Write_Single_Register(57, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -310,11 +299,10 @@ Partial Public Class Procedura_guidata
             pBar.Value = 56
 
 
-            ReDim outMB(0)
             ' Fault values for channels 1 to 8 go to registers 58 to 65 in order. The Decimal is
             ' converted to Integer, so a fractional value is rounded.
-            outMB(0) = NumericUpDownForzaturaVal1.Value
-            reply = mRtu.Write_Single_Register(58, outMB(0))
+            outMB = NumericUpDownForzaturaVal1.Value
+            reply = mRtu.Write_Single_Register(58, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -322,9 +310,8 @@ Partial Public Class Procedura_guidata
             pBar.Value = 64
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal2.Value
-            reply = mRtu.Write_Single_Register(59, outMB(0))
+            outMB = NumericUpDownForzaturaVal2.Value
+            reply = mRtu.Write_Single_Register(59, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -332,9 +319,8 @@ Partial Public Class Procedura_guidata
             pBar.Value = 72
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal3.Value
-            reply = mRtu.Write_Single_Register(60, outMB(0))
+            outMB = NumericUpDownForzaturaVal3.Value
+            reply = mRtu.Write_Single_Register(60, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -342,9 +328,8 @@ Partial Public Class Procedura_guidata
             pBar.Value = 80
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal4.Value
-            reply = mRtu.Write_Single_Register(61, outMB(0))
+            outMB = NumericUpDownForzaturaVal4.Value
+            reply = mRtu.Write_Single_Register(61, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -352,9 +337,8 @@ Partial Public Class Procedura_guidata
             pBar.Value = 88
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal5.Value
-            reply = mRtu.Write_Single_Register(62, outMB(0))
+            outMB = NumericUpDownForzaturaVal5.Value
+            reply = mRtu.Write_Single_Register(62, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -362,9 +346,8 @@ Partial Public Class Procedura_guidata
             pBar.Value = 90
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal6.Value
-            reply = mRtu.Write_Single_Register(63, outMB(0))
+            outMB = NumericUpDownForzaturaVal6.Value
+            reply = mRtu.Write_Single_Register(63, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -372,18 +355,16 @@ Partial Public Class Procedura_guidata
             pBar.Value = 92
 
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal7.Value
-            reply = mRtu.Write_Single_Register(64, outMB(0))
+            outMB = NumericUpDownForzaturaVal7.Value
+            reply = mRtu.Write_Single_Register(64, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
             End If
             pBar.Value = 94
 
-            ReDim outMB(0)
-            outMB(0) = NumericUpDownForzaturaVal8.Value
-            reply = mRtu.Write_Single_Register(65, outMB(0))
+            outMB = NumericUpDownForzaturaVal8.Value
+            reply = mRtu.Write_Single_Register(65, outMB)
             If reply.Length = 0 Then
                 sendModbusError(Nothing, sh)
                 Return False
@@ -416,8 +397,7 @@ Partial Public Class Procedura_guidata
         outMB(0) = reply(ind + 1) Mod &H100
         outMB(3) = reply(ind + 0) \ &H100
         outMB(2) = reply(ind + 0) Mod &H100
-        Dim v As Single = BitConverter.ToSingle(outMB, 0)
-        Return v
+        Return BitConverter.ToSingle(outMB, 0)
     End Function
 
     ''' <summary>
@@ -477,8 +457,7 @@ Partial Public Class Procedura_guidata
     ''' negative, and CULng then throws.
     ''' </summary>
     Private Function getUnsignedLong(ByRef reply() As Integer, ByVal ind As Integer) As ULong
-        Dim v As ULong = CULng(reply(ind) * &H10000L + reply(ind + 1))
-        Return v
+        Return CULng(reply(ind) * &H10000L + reply(ind + 1))
     End Function
 
 End Class
