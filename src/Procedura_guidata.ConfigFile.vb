@@ -94,8 +94,7 @@ Partial Public Class Procedura_guidata
     ''' through.
     ''' </summary>
     Private Function encodeCmb(ByRef c As Windows.Forms.ComboBox) As String
-        Dim a As String = ""
-        a = c.Items(c.SelectedIndex)
+        Dim a As String = c.Items(c.SelectedIndex)
         a &= "," & String.Format("{0}", c.SelectedIndex)
         Return a
     End Function

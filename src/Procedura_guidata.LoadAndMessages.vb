@@ -121,19 +121,15 @@ Partial Public Class Procedura_guidata
         Next
     End Sub
     Private Function Right_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim retval As UInt32
         ' Integer division by 2^nr_bit acts as a logical right shift, e.g. 4660 shifted 4 gives
         ' 291.
-        retval = CLng(valore) \ CLng(Math.Pow(2, nr_bit))
-        Return retval
+        Return CLng(valore) \ CLng(Math.Pow(2, nr_bit))
     End Function
     Private Function Left_Shift(ByVal valore As UInt32, ByVal nr_bit As Integer) As UInt32
-        Dim retval As UInt32
         ' The product is a Double. CUInt rounds it and throws OverflowException above
         ' UInt32.MaxValue instead of dropping high bits as << does: 1 shifted 31 gives 2147483648,
         ' but 2 shifted 31 throws.
-        retval = CUInt(valore * Math.Pow(2, nr_bit))
-        Return retval
+        Return CUInt(valore * Math.Pow(2, nr_bit))
     End Function
 
     Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

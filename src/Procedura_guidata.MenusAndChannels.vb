@@ -99,8 +99,7 @@ Partial Public Class Procedura_guidata
     ''' non-numeric character there makes CInt throw.
     ''' </summary>
     Private Function convertVersionDratefen(ByVal s As String) As System.Version
-        Dim currentVersion As New System.Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
-        Return currentVersion 'versione corrente sensore
+        Return New System.Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
     End Function
     ''' <summary>
     ''' Opens whatever the keyUpdate entry of the ini file names, through Process.Start. Any failure
@@ -108,10 +107,6 @@ Partial Public Class Procedura_guidata
     ''' which yields an empty string that Process.Start rejects.
     ''' </summary>
     Private Sub checkVersione()
-        'versioni EasyZ8tc
-        Dim currentVersion As System.Version = Nothing
-        Dim runningVersion As String = ""
-
         Try
 
             Dim aggiornamento As String = INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
@@ -737,11 +732,9 @@ Partial Public Class Procedura_guidata
     ''' (index 0 or -1), so a type already chosen stays. Each branch exits after its channel.
     ''' </summary>
     Private Sub ComboBoxTipoX_mV_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipo2_mV.SelectedIndexChanged, ComboBoxTipo1_mV.SelectedIndexChanged, ComboBoxTipo4_mV.SelectedIndexChanged, ComboBoxTipo3_mV.SelectedIndexChanged, ComboBoxTipo6_mV.SelectedIndexChanged, ComboBoxTipo5_mV.SelectedIndexChanged, ComboBoxTipo8_mV.SelectedIndexChanged, ComboBoxTipo7_mV.SelectedIndexChanged
-        Dim index_first As Boolean
         If sender.Equals(ComboBoxTipo1_mV) Then
             'cambio tutte le tipologie del 1mo gruppo
-            index_first = (ComboBoxTipo1_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo1_mV.SelectedIndex = 0 Then
                 ComboBoxTipo1.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo1.SelectedIndex <= 0 Then
                 ComboBoxTipo1.SelectedIndex = 1 '°C
@@ -751,8 +744,7 @@ Partial Public Class Procedura_guidata
         End If
         If sender.Equals(ComboBoxTipo2_mV) Then
             'cambio tutte le tipologie del 2do gruppo
-            index_first = (ComboBoxTipo2_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo2_mV.SelectedIndex = 0 Then
                 ComboBoxTipo2.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo2.SelectedIndex <= 0 Then
                 ComboBoxTipo2.SelectedIndex = 1 '°C
@@ -763,8 +755,7 @@ Partial Public Class Procedura_guidata
 
         If sender.Equals(ComboBoxTipo3_mV) Then
             'cambio tutte le tipologie del 3to gruppo
-            index_first = (ComboBoxTipo3_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo3_mV.SelectedIndex = 0 Then
                 ComboBoxTipo3.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo3.SelectedIndex <= 0 Then
                 ComboBoxTipo3.SelectedIndex = 1 '°C
@@ -774,8 +765,7 @@ Partial Public Class Procedura_guidata
         End If
         If sender.Equals(ComboBoxTipo4_mV) Then
             'cambio tutte le tipologie del 4to gruppo
-            index_first = (ComboBoxTipo4_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo4_mV.SelectedIndex = 0 Then
                 ComboBoxTipo4.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo4.SelectedIndex <= 0 Then
                 ComboBoxTipo4.SelectedIndex = 1 '°C
@@ -787,8 +777,7 @@ Partial Public Class Procedura_guidata
 
         If sender.Equals(ComboBoxTipo5_mV) Then
             'cambio tutte le tipologie del 5to gruppo
-            index_first = (ComboBoxTipo5_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo5_mV.SelectedIndex = 0 Then
                 ComboBoxTipo5.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo5.SelectedIndex <= 0 Then
                 ComboBoxTipo5.SelectedIndex = 1 '°C
@@ -798,8 +787,7 @@ Partial Public Class Procedura_guidata
         End If
         If sender.Equals(ComboBoxTipo6_mV) Then
             'cambio tutte le tipologie del 6to gruppo
-            index_first = (ComboBoxTipo6_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo6_mV.SelectedIndex = 0 Then
                 ComboBoxTipo6.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo6.SelectedIndex <= 0 Then
                 ComboBoxTipo6.SelectedIndex = 1 '°C
@@ -811,8 +799,7 @@ Partial Public Class Procedura_guidata
 
         If sender.Equals(ComboBoxTipo7_mV) Then
             'cambio tutte le tipologie del 7mo gruppo
-            index_first = (ComboBoxTipo7_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo7_mV.SelectedIndex = 0 Then
                 ComboBoxTipo7.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo7.SelectedIndex <= 0 Then
                 ComboBoxTipo7.SelectedIndex = 1 '°C
@@ -822,8 +809,7 @@ Partial Public Class Procedura_guidata
         End If
         If sender.Equals(ComboBoxTipo8_mV) Then
             'cambio tutte le tipologie dell'8vo gruppo
-            index_first = (ComboBoxTipo8_mV.SelectedIndex = 0)
-            If index_first Then
+            If ComboBoxTipo8_mV.SelectedIndex = 0 Then
                 ComboBoxTipo8.SelectedIndex = 0 'n/a ohm
             ElseIf ComboBoxTipo8.SelectedIndex <= 0 Then
                 ComboBoxTipo8.SelectedIndex = 1 '°C
