@@ -93,13 +93,13 @@ Partial Public Class Procedura_guidata
 
 
     End Sub
-    Private Sub cambiaLingua(ByVal b As Boolean)
+    Private Sub cambiaLingua(ByVal warnRestart As Boolean)
         Dim f As New frmSelezioneLinguaggio(cult)
-        ' On cancel the INI file is left unchanged. b only controls whether the restart warning
-        ' appears.
+        ' On cancel the INI file is left unchanged. warnRestart only controls whether the restart
+        ' warning appears.
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
             clsINI.INI_SCRIVI(inifile, sezGenerale, keyLang, f.cult)
-            If b Then
+            If warnRestart Then
                 visualizzaMsg(My.Resources.avvertimentoRestart)
             End If
         End If

@@ -184,15 +184,15 @@ Partial Public Class Procedura_guidata
     ''' If that call throws, the help opens with no keyword.
     ''' </summary>
     Private Sub showHelp()
-        Dim k As String
-        k = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), My.Resources.HelpFile)
+        Dim helpPath As String
+        helpPath = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), My.Resources.HelpFile)
         Try
-            Dim s As String
-            s = INI_LEGGI(inifile, sezHelp & cult, String.Format("{0}", stato), "")
+            Dim keyword As String
+            keyword = INI_LEGGI(inifile, sezHelp & cult, String.Format("{0}", stato), "")
 
-            Help.ShowHelp(Me, k, HelpNavigator.KeywordIndex, s)
+            Help.ShowHelp(Me, helpPath, HelpNavigator.KeywordIndex, keyword)
         Catch ex As Exception
-            Help.ShowHelp(Me, k)
+            Help.ShowHelp(Me, helpPath)
         End Try
 
     End Sub

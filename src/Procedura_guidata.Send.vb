@@ -391,13 +391,13 @@ Partial Public Class Procedura_guidata
     ''' empty reply gives 0, and a word outside 0 to 65535 throws when split into bytes.
     ''' </summary>
     Private Function getFloat(ByRef reply() As Integer, ByVal ind As Integer) As Single
-        Dim outMB(3) As Byte
+        Dim bytes(3) As Byte
         If reply.Length = 0 Then Return 0
-        outMB(1) = reply(ind + 1) \ &H100
-        outMB(0) = reply(ind + 1) Mod &H100
-        outMB(3) = reply(ind + 0) \ &H100
-        outMB(2) = reply(ind + 0) Mod &H100
-        Return BitConverter.ToSingle(outMB, 0)
+        bytes(1) = reply(ind + 1) \ &H100
+        bytes(0) = reply(ind + 1) Mod &H100
+        bytes(3) = reply(ind + 0) \ &H100
+        bytes(2) = reply(ind + 0) Mod &H100
+        Return BitConverter.ToSingle(bytes, 0)
     End Function
 
     ''' <summary>

@@ -55,7 +55,7 @@ Public Class SerialTests
             w.Click(w.Form.btnAvanti)
             w.Form.btnRicercaAut.PerformClick()
             w.Form.btnStopRicAut.PerformClick()
-            w.Pump(300)
+            Wizard.Pump(300)
             Assert.False(w.Form.Timer3.Enabled)
             Assert.Equal("TabPage30", w.Page())
         End Using
